@@ -1,0 +1,32 @@
+Partial Public Class WebForm1
+    Inherits System.Web.UI.Page
+
+    ''' <summary>
+    ''' Runs on every request, postbacks included, so the print is rebuilt each time.
+    ''' </summary>
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            Dim rptTrinity As New PO.Transaction.Alexandria
+            rptTrinity.TransactionSeries = "PO"
+            rptTrinity.TransactionDate = "2015-11-05 00:00:00.000"
+            rptTrinity.TransactionNumber = 10
+            rptTrinity.StoreCode = 1
+            rptTrinity.IsPending = False
+            rptTrinity.Type = "POCopy"
+
+            rptTrinity.FilePath = "D:\Projects\Web\Shared\eShopaid\eShopaidPOPrint2\Alexandria\Alexandria"
+
+            ' If CreatePrint throws, the viewer gets no report; the handler below hides viewer and
+            ' toolbar and shows only the exception message.
+            rptViewer.Report = rptTrinity.CreatePrint()
+
+        Catch ex As Exception
+            ReportToolbar1.Visible = False
+            rptViewer.Visible = False
+            ReportToolbar1.Visible = False
+            lblResult.Visible = True
+            lblResult.InnerText = ex.Message
+        End Try
+    End Sub
+
+End Class
