@@ -6,19 +6,19 @@ Partial Public Class WebForm1
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            Dim rptTrinity As New PO.Transaction.Alexandria
-            rptTrinity.TransactionSeries = "PO"
-            rptTrinity.TransactionDate = "2015-11-05 00:00:00.000"
-            rptTrinity.TransactionNumber = 10
-            rptTrinity.StoreCode = 1
-            rptTrinity.IsPending = False
-            rptTrinity.Type = "POCopy"
+            Dim rptAlexandria As New PO.Transaction.Alexandria
+            rptAlexandria.TransactionSeries = "PO"
+            rptAlexandria.TransactionDate = "2015-11-05 00:00:00.000"
+            rptAlexandria.TransactionNumber = 10
+            rptAlexandria.StoreCode = 1
+            rptAlexandria.IsPending = False
+            rptAlexandria.Type = "POCopy"
 
-            rptTrinity.FilePath = "D:\Projects\Web\Shared\eShopaid\eShopaidPOPrint2\Alexandria\Alexandria"
+            rptAlexandria.FilePath = "D:\Projects\Web\Shared\eShopaid\eShopaidPOPrint2\Alexandria\Alexandria"
 
             ' If CreatePrint throws, the viewer gets no report; the handler below hides viewer and
             ' toolbar and shows only the exception message.
-            rptViewer.Report = rptTrinity.CreatePrint()
+            rptViewer.Report = rptAlexandria.CreatePrint()
 
         Catch ex As Exception
             ReportToolbar1.Visible = False
