@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class RPO4Alexandria
 
-    Private Sub cellFree_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellUM.BeforePrint
+    Private Sub cellUM_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellUM.BeforePrint
 
     End Sub
 
