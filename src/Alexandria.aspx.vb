@@ -23,7 +23,6 @@ Partial Public Class WebForm1
         Catch ex As Exception
             ReportToolbar1.Visible = False
             rptViewer.Visible = False
-            ReportToolbar1.Visible = False
             lblResult.Visible = True
             lblResult.InnerText = ex.Message
         End Try
